@@ -26,9 +26,9 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.txtNiin = New System.Windows.Forms.TextBox()
         Me.MTP_masterBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.MAN_DREPDataSet = New WindowsApplication1.MAN_DREPDataSet()
-        Me.MTP_masterTableAdapter = New WindowsApplication1.MAN_DREPDataSetTableAdapters.MTP_masterTableAdapter()
-        Me.TableAdapterManager = New WindowsApplication1.MAN_DREPDataSetTableAdapters.TableAdapterManager()
+        Me.MAN_DREPDataSet = New DREP_Man.MAN_DREPDataSet()
+        Me.MTP_masterTableAdapter = New DREP_Man.MAN_DREPDataSetTableAdapters.MTP_masterTableAdapter()
+        Me.TableAdapterManager = New DREP_Man.MAN_DREPDataSetTableAdapters.TableAdapterManager()
         Me.txtFSC = New System.Windows.Forms.TextBox()
         Me.txtNoun = New System.Windows.Forms.TextBox()
         Me.txtMMAC = New System.Windows.Forms.TextBox()
@@ -78,7 +78,7 @@ Partial Class Form1
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.Connection = Nothing
-        Me.TableAdapterManager.UpdateOrder = WindowsApplication1.MAN_DREPDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = DREP_Man.MAN_DREPDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'txtFSC
         '
@@ -252,10 +252,10 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents txtNiin As System.Windows.Forms.TextBox
-    Friend WithEvents MAN_DREPDataSet As WindowsApplication1.MAN_DREPDataSet
+    Friend WithEvents MAN_DREPDataSet As DREP_Man.MAN_DREPDataSet
     Friend WithEvents MTP_masterBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents MTP_masterTableAdapter As WindowsApplication1.MAN_DREPDataSetTableAdapters.MTP_masterTableAdapter
-    Friend WithEvents TableAdapterManager As WindowsApplication1.MAN_DREPDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents MTP_masterTableAdapter As DREP_Man.MAN_DREPDataSetTableAdapters.MTP_masterTableAdapter
+    Friend WithEvents TableAdapterManager As DREP_Man.MAN_DREPDataSetTableAdapters.TableAdapterManager
     Friend WithEvents txtFSC As System.Windows.Forms.TextBox
     Friend WithEvents txtNoun As System.Windows.Forms.TextBox
     Friend WithEvents txtMMAC As System.Windows.Forms.TextBox

@@ -26,7 +26,7 @@ Public Class DataSetTests
         ds.past_repair.Addpast_repairRow(row)
 
         Assert.IsTrue(row.IsFirstQuarterPastRepairNull())
-        Assert.Throws(Of StrongTypingException)(Sub() Dim unused = row.FirstQuarterPastRepair)
+        Assert.Throws(Of StrongTypingException)(Sub() row.FirstQuarterPastRepair.ToString())
         row.FirstQuarterPastRepair = 4
         Assert.IsFalse(row.IsFirstQuarterPastRepairNull())
         row.SetFirstQuarterPastRepairNull()

@@ -1,0 +1,174 @@
+Imports System.Data.SqlClient
+Imports DREP_Man
+Imports DREP_Man.MAN_DREPDataSetTableAdapters
+
+' Job 6 against the SQL Server stand-in: DREPMan's own TableAdapters insert, fill, update and delete,
+' with the optimistic-concurrency checks of their given SQL (all original values, or the timestamp).
+<TestFixture>
+Public Class StandInAdapterTests
+    Private Shared ReadOnly Rides As New Date(2024, 1, 2, 3, 4, 5, 120)
+
+    <SetUp>
+    Public Sub ClearTables()
+        For Each table In {"past_repair", "dbo_tblDataDates", "dbo_part_description", "MTP_master"}
+            StandIn.Execute("DELETE FROM [dbo].[" & table & "]")
+        Next
+    End Sub
+
+    Private Shared Function InsertDataDates(msg As String) As Integer
+        Return New dbo_tblDataDatesTableAdapter().Insert(Rides, Nothing, #3/4/2024#, Nothing, Nothing, "202401", "Q2",
+                                                         True, msg, "help", Nothing, False, True, "flag", Nothing, "www")
+    End Function
+
+    ' --- Insert, then Fill: the values come back in the typed columns
+
+    <Test>
+    Public Sub InsertedRowFills_NVarCharIntAndNull()
+        Dim adapter As New past_repairTableAdapter()
+        Assert.AreEqual(1, adapter.Insert("001234567", 1, 2, Nothing, 4, 5, 6))
+        Dim table = adapter.GetData()
+        Assert.AreEqual(1, table.Count)
+        Assert.AreEqual("001234567", table(0).NIIN)
+        Assert.AreEqual(2, table(0).SecondQuarterPastRepair)
+        Assert.IsTrue(table(0).IsThirdQuarterPastRepairNull())
+        Assert.AreEqual(6, table(0).ThirdQuarterPastAddlRepair)
+    End Sub
+
+    <Test>
+    Public Sub InsertedRowFills_DateTimeBitLongTextAndTimestamp()
+        Dim longText = New String("x"c, 5000)
+        Assert.AreEqual(1, InsertDataDates(longText))
+        Dim row = New dbo_tblDataDatesTableAdapter().GetData()(0)
+        Assert.AreEqual(Rides, row.RIDES_Date)
+        Assert.AreEqual(#3/4/2024#, row.OO_Date)
+        Assert.IsTrue(row.IsOC_DateNull())
+        Assert.AreEqual(longText, row.Msg)
+        Assert.IsTrue(row.GetOff)
+        Assert.IsFalse(row.NewGetOff)
+        Assert.IsTrue(row.IsPasswordNull())
+        Assert.AreEqual(8, row.SSMA_TimeStamp.Length)
+    End Sub
+
+    <Test>
+    Public Sub InsertedRowFills_SmallIntRealAndDateTime()
+        Dim adapter As New dbo_part_descriptionTableAdapter()
+        adapter.Insert(42, "1560", "001234567", "AB", "VALVE", "PN-1", "SC1", "IMC", "ES", "PMS", "PCTM", "WRTM", "Y",
+                       "WUC1", 12, -3, 7, "N", 0.25F, 1.5F, 100, "Y", 2.75F, "N", "J", 9, #5/6/2023 7:08:09 AM#)
+        Dim row = adapter.GetData().FindByniin_id(42)
+        Assert.AreEqual("VALVE", row.noun)
+        Assert.AreEqual(CShort(-3), row.depot_rpr_limit)
+        Assert.AreEqual(0.25F, row.pap)
+        Assert.AreEqual(2.75F, row.spt_k_factor)
+        Assert.AreEqual(#5/6/2023 7:08:09 AM#, row.time_stamp)
+    End Sub
+
+    <Test>
+    Public Sub InsertedRowFills_FloatAndBracketedColumns()
+        Dim adapter As New MTP_masterTableAdapter()
+        adapter.Insert("001234567", "1560", "VALVE", "AB", "SR", "SHOP1", 2.5, 1, 2, 3, 4, 5, 6, 7, 8, "CN-1", 9, "1560001234567",
+                       10, 11, "SOS", 12, "Y", "N", "Y", "N", 0.125, 13, "HP", 14, 15, "NAME", "ORG", "PHONE", 16, 17, 18, 19)
+        Dim table As New MAN_DREPDataSet.MTP_masterDataTable()
+        Assert.AreEqual(1, adapter.Fill(table))
+        Assert.AreEqual(2.5, table(0).QDR)
+        Assert.AreEqual(0.125, table(0).Sort_Value)
+        Assert.AreEqual("CN-1", table(0)._CNTL_NR)
+        Assert.AreEqual(15, table(0)._BACKORDERS_JCS)
+        Assert.AreEqual(19, table(0).Base_Assets)
+    End Sub
+
+    ' --- Update(table): saves a changed row; stale original values raise DBConcurrencyException
+
+    <Test>
+    Public Sub UpdateSavesAChangedRow()
+        Dim adapter As New past_repairTableAdapter()
+        adapter.Insert("001234567", 1, 2, 3, 4, 5, 6)
+        Dim table = adapter.GetData()
+        table(0).FirstQuarterPastRepair = 10
+        table(0).SetSecondQuarterPastRepairNull()
+        Assert.AreEqual(1, adapter.Update(table))
+        Dim saved = adapter.GetData()(0)
+        Assert.AreEqual(10, saved.FirstQuarterPastRepair)
+        Assert.IsTrue(saved.IsSecondQuarterPastRepairNull())
+    End Sub
+
+    <Test>
+    Public Sub UpdateSavesAChangedRowAndRefreshesItsTimestamp()
+        InsertDataDates("old")
+        Dim adapter As New dbo_tblDataDatesTableAdapter()
+        Dim table = adapter.GetData()
+        Dim before = table(0).SSMA_TimeStamp
+        table(0).Msg = "new"
+        Assert.AreEqual(1, adapter.Update(table))
+        Assert.AreNotEqual(before, table(0).SSMA_TimeStamp)
+        table(0).HelpMsg = "newer"
+        Assert.AreEqual(1, adapter.Update(table))
+        Dim saved = adapter.GetData()(0)
+        Assert.AreEqual("new", saved.Msg)
+        Assert.AreEqual("newer", saved.HelpMsg)
+    End Sub
+
+    <Test>
+    Public Sub UpdateWithStaleValuesRaisesDBConcurrencyException()
+        Dim adapter As New past_repairTableAdapter()
+        adapter.Insert("001234567", 1, 2, 3, 4, 5, 6)
+        Dim mine = adapter.GetData()
+        Dim theirs = adapter.GetData()
+        theirs(0).ThirdQuarterPastRepair = 30
+        adapter.Update(theirs)
+        mine(0).FirstQuarterPastRepair = 10
+        Assert.Throws(Of DBConcurrencyException)(Sub() adapter.Update(mine))
+        Assert.AreEqual(1, adapter.GetData()(0).FirstQuarterPastRepair)
+    End Sub
+
+    <Test>
+    Public Sub UpdateWithStaleTimestampRaisesDBConcurrencyException()
+        InsertDataDates("old")
+        Dim adapter As New dbo_tblDataDatesTableAdapter()
+        Dim mine = adapter.GetData()
+        StandIn.Execute("UPDATE [dbo].[dbo_tblDataDates] SET [HelpMsg] = @p0", "changed meanwhile")
+        mine(0).Msg = "mine"
+        Assert.Throws(Of DBConcurrencyException)(Sub() adapter.Update(mine))
+        Assert.AreEqual("old", adapter.GetData()(0).Msg)
+    End Sub
+
+    ' --- Delete
+
+    <Test>
+    Public Sub DeleteRemovesARow()
+        Dim adapter As New past_repairTableAdapter()
+        adapter.Insert("001234567", 1, 2, Nothing, 4, 5, 6)
+        adapter.Insert("007654321", 1, 2, 3, 4, 5, 6)
+        Assert.AreEqual(1, adapter.Delete("001234567", 1, 2, Nothing, 4, 5, 6))
+        Dim left = adapter.GetData()
+        Assert.AreEqual(1, left.Count)
+        Assert.AreEqual("007654321", left(0).NIIN)
+    End Sub
+
+    <Test>
+    Public Sub DeletedRowIsRemovedByUpdate_AndNotWithAStaleTimestamp()
+        InsertDataDates("old")
+        Dim adapter As New dbo_tblDataDatesTableAdapter()
+        Dim stale = adapter.GetData()(0).SSMA_TimeStamp
+        StandIn.Execute("UPDATE [dbo].[dbo_tblDataDates] SET [Msg] = @p0", "changed")
+        Assert.AreEqual(0, adapter.Delete(Rides, stale))
+        Dim table = adapter.GetData()
+        table(0).Delete()
+        Assert.AreEqual(1, adapter.Update(table))
+        Assert.AreEqual(0, adapter.GetData().Count)
+    End Sub
+
+    ' --- Failures come back as SqlException
+
+    <Test>
+    Public Sub CommandOnMissingTableRaisesSqlException()
+        Assert.Throws(Of SqlException)(Sub() StandIn.Execute("SELECT * FROM [dbo].[no_such_table]"))
+        Assert.Throws(Of SqlException)(Sub() StandIn.Execute("DELETE FROM dbo.no_such_table WHERE NIIN = @p0", "001234567"))
+    End Sub
+
+    <Test>
+    Public Sub InsertOfADuplicateKeyRaisesSqlException()
+        Dim adapter As New past_repairTableAdapter()
+        adapter.Insert("001234567", 1, 2, 3, 4, 5, 6)
+        Assert.Throws(Of SqlException)(Sub() adapter.Insert("001234567", 1, 2, 3, 4, 5, 6))
+    End Sub
+End Class

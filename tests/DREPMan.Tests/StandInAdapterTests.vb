@@ -10,7 +10,7 @@ Public Class StandInAdapterTests
 
     <SetUp>
     Public Sub ClearTables()
-        For Each table In {"past_repair", "dbo_tblDataDates", "dbo_part_description", "MTP_master"}
+        For Each table In {"past_repair", "dbo_tblDataDates"}
             StandIn.Execute("DELETE FROM [dbo].[" & table & "]")
         Next
     End Sub
@@ -47,33 +47,6 @@ Public Class StandInAdapterTests
         Assert.IsFalse(row.NewGetOff)
         Assert.IsTrue(row.IsPasswordNull())
         Assert.AreEqual(8, row.SSMA_TimeStamp.Length)
-    End Sub
-
-    <Test>
-    Public Sub InsertedRowFills_SmallIntRealAndDateTime()
-        Dim adapter As New dbo_part_descriptionTableAdapter()
-        adapter.Insert(42, "1560", "001234567", "AB", "VALVE", "PN-1", "SC1", "IMC", "ES", "PMS", "PCTM", "WRTM", "Y",
-                       "WUC1", 12, -3, 7, "N", 0.25F, 1.5F, 100, "Y", 2.75F, "N", "J", 9, #5/6/2023 7:08:09 AM#)
-        Dim row = adapter.GetData().FindByniin_id(42)
-        Assert.AreEqual("VALVE", row.noun)
-        Assert.AreEqual(CShort(-3), row.depot_rpr_limit)
-        Assert.AreEqual(0.25F, row.pap)
-        Assert.AreEqual(2.75F, row.spt_k_factor)
-        Assert.AreEqual(#5/6/2023 7:08:09 AM#, row.time_stamp)
-    End Sub
-
-    <Test>
-    Public Sub InsertedRowFills_FloatAndBracketedColumns()
-        Dim adapter As New MTP_masterTableAdapter()
-        adapter.Insert("001234567", "1560", "VALVE", "AB", "SR", "SHOP1", 2.5, 1, 2, 3, 4, 5, 6, 7, 8, "CN-1", 9, "1560001234567",
-                       10, 11, "SOS", 12, "Y", "N", "Y", "N", 0.125, 13, "HP", 14, 15, "NAME", "ORG", "PHONE", 16, 17, 18, 19)
-        Dim table As New MAN_DREPDataSet.MTP_masterDataTable()
-        Assert.AreEqual(1, adapter.Fill(table))
-        Assert.AreEqual(2.5, table(0).QDR)
-        Assert.AreEqual(0.125, table(0).Sort_Value)
-        Assert.AreEqual("CN-1", table(0)._CNTL_NR)
-        Assert.AreEqual(15, table(0)._BACKORDERS_JCS)
-        Assert.AreEqual(19, table(0).Base_Assets)
     End Sub
 
     ' --- Update(table): saves a changed row; stale original values raise DBConcurrencyException

@@ -23,9 +23,10 @@ with_stand_in() {
 
 case "${1:-}" in
   test)
+    packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
     out=$(mktemp)
     status=0
-    display mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
+    display mono "$packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
       tests/DREPMan.Tests/bin/Debug/net48/DREPMan.Tests.dll --noresult 2>&1 | tee "$out" || status=$?
     sed -n 's/^ *Test Count: [0-9]*, Passed: \([0-9]*\), Failed: \([0-9]*\).*/\1 passed, \2 failed/p' "$out"
     rm -f "$out"

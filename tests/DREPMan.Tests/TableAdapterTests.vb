@@ -85,8 +85,13 @@ Public Class TableAdapterTests
     <Test>
     Public Sub UpdateAllSavesAddedChangedAndDeletedRows()
         Dim ds = ChangedSwitchboard()
+        ' An adapter that has already opened its connection joins the manager too.
+        Dim applicationData As New dbo_ApplicationDataTableAdapter()
+        applicationData.Fill(ds.dbo_ApplicationData)
+        Dim adapters = Manager()
+        adapters.dbo_ApplicationDataTableAdapter = applicationData
 
-        Assert.AreEqual(3, Manager().UpdateAll(ds))
+        Assert.AreEqual(3, adapters.UpdateAll(ds))
         Assert.AreEqual("1/1=Open form;1/3=Print", SwitchboardRows())
         Assert.IsFalse(ds.HasChanges())
     End Sub

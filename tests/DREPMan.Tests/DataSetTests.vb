@@ -1,7 +1,7 @@
 Imports System.IO
 Imports DREP_Man
 
-' Job 8: the typed DataSet on its own, no database.
+' The typed DataSet on its own, no database.
 <TestFixture>
 Public Class DataSetTests
 

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 
-' Jobs 1 to 4 against the SQL Server stand-in: DREPMan's main window (003's Form1) and
-' WindowsApplication1's Form1 load MAN_DREP on Load and browse MTP_master with their navigators.
+' DREPMan's main window (003's Form1) and WindowsApplication1's Form1 load MAN_DREP from the SQL Server
+' stand-in on Load and browse MTP_master with their navigators.
 <TestFixture>
 Public Class FormTests
 

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports DREP_Man
 Imports DREP_Man.MAN_DREPDataSetTableAdapters
 
-' Job 6 against the SQL Server stand-in: DREPMan's own TableAdapters insert, fill, update and delete,
+' The SQL Server stand-in runs DREPMan's own TableAdapters: they insert, fill, update and delete,
 ' with the optimistic-concurrency checks of their given SQL (all original values, or the timestamp).
 <TestFixture>
 Public Class StandInAdapterTests

@@ -4,7 +4,7 @@ Imports System.Linq
 Imports DREP_Man
 Imports DREP_Man.MAN_DREPDataSetTableAdapters
 
-' Jobs 5 and 7 against the SQL Server stand-in, through the adapters that Form1 and TableAdapterManager use.
+' Loading and saving against the SQL Server stand-in, through the adapters that Form1 and TableAdapterManager use.
 <TestFixture>
 Public Class TableAdapterTests
 

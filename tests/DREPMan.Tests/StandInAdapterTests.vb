@@ -6,7 +6,7 @@ Imports DREP_Man.MAN_DREPDataSetTableAdapters
 ' with the optimistic-concurrency checks of their given SQL (all original values, or the timestamp).
 <TestFixture>
 Public Class StandInAdapterTests
-    Private Shared ReadOnly Rides As New Date(2024, 1, 2, 3, 4, 5, 120)
+    Private Shared ReadOnly RidesDate As New Date(2024, 1, 2, 3, 4, 5, 120)
 
     <SetUp>
     Public Sub ClearTables()
@@ -16,7 +16,7 @@ Public Class StandInAdapterTests
     End Sub
 
     Private Shared Function InsertDataDates(msg As String) As Integer
-        Return New dbo_tblDataDatesTableAdapter().Insert(Rides, Nothing, #3/4/2024#, Nothing, Nothing, "202401", "Q2",
+        Return New dbo_tblDataDatesTableAdapter().Insert(RidesDate, Nothing, #3/4/2024#, Nothing, Nothing, "202401", "Q2",
                                                          True, msg, "help", Nothing, False, True, "flag", Nothing, "www")
     End Function
 
@@ -39,7 +39,7 @@ Public Class StandInAdapterTests
         Dim longText = New String("x"c, 5000)
         Assert.AreEqual(1, InsertDataDates(longText))
         Dim row = New dbo_tblDataDatesTableAdapter().GetData()(0)
-        Assert.AreEqual(Rides, row.RIDES_Date)
+        Assert.AreEqual(RidesDate, row.RIDES_Date)
         Assert.AreEqual(#3/4/2024#, row.OO_Date)
         Assert.IsTrue(row.IsOC_DateNull())
         Assert.AreEqual(longText, row.Msg)
@@ -123,7 +123,7 @@ Public Class StandInAdapterTests
         Dim adapter As New dbo_tblDataDatesTableAdapter()
         Dim stale = adapter.GetData()(0).SSMA_TimeStamp
         StandIn.Execute("UPDATE [dbo].[dbo_tblDataDates] SET [Msg] = @p0", "changed")
-        Assert.AreEqual(0, adapter.Delete(Rides, stale))
+        Assert.AreEqual(0, adapter.Delete(RidesDate, stale))
         Dim table = adapter.GetData()
         table(0).Delete()
         Assert.AreEqual(1, adapter.Update(table))

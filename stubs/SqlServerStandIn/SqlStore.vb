@@ -26,10 +26,10 @@ Friend Module SqlStore
                     End While
                 End Using
             End Using
-            For Each tc In rowversions
+            For Each tableAndColumn In rowversions
                 For Each change In {"INSERT", "UPDATE"}
                     Execute(db, String.Format("CREATE TRIGGER [{0}_{1}_{2}] AFTER {2} ON [{0}] BEGIN " &
-                                              "UPDATE [{0}] SET [{1}] = randomblob(8) WHERE rowid = NEW.rowid; END", tc(0), tc(1), change))
+                                              "UPDATE [{0}] SET [{1}] = randomblob(8) WHERE rowid = NEW.rowid; END", tableAndColumn(0), tableAndColumn(1), change))
                 Next
             Next
         End Using
